@@ -1,0 +1,158 @@
+Public Class GYMNAST_SCORE
+    'Initialize isAdding boolean
+    Dim IsAdding As Boolean
+    'Initialize integers
+    Dim i As Integer
+
+    Private Sub GYMNASTBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GYMNASTBindingNavigatorSaveItem.Click
+        Try
+            ' Validate commits the value still being typed in the focused control, and EndEdit
+            ' pushes the pending edit into the row; without them, UpdateAll would miss the last
+            ' change.
+            Me.Validate()
+            Me.GYMNASTBindingSource.EndEdit()
+            ' Only GYMNASTTableAdapter is set on the manager, so this writes gymnast rows; the
+            ' adapters left as Nothing are skipped.
+            Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
+
+        Catch ex As Exception
+            MsgBox("Validation Error. Please try again.", , "Error")
+        End Try
+    End Sub
+
+    Private Sub GYMNAST_SCORE_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Fill the data for the gymnasts in the table
+        Me.HOUSEHOLDTableAdapter.Fill(Me.SoltaBexDataSet.HOUSEHOLD)
+        ' EVENT is a Visual Basic keyword, so the typed table property is _EVENT.
+        Me.EVENTTableAdapter.Fill(Me.SoltaBexDataSet._EVENT)
+        Me.SCORETableAdapter.Fill(Me.SoltaBexDataSet.SCORE)
+        Me.SCORETableAdapter.Fill(Me.SoltaBexDataSet.SCORE)
+        Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
+
+    End Sub
+    'Prompt IsAdding as true
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        IsAdding = True
+    End Sub
+
+    Private Sub GYMNASTBindingSource_CurrentItemChanged(sender As Object, e As EventArgs) Handles GYMNASTBindingSource.CurrentItemChanged
+        Try
+            If IsAdding = True Then
+                'Set SQL to SELECT command and retrieve largest ID number in parent DB and increment
+                Dim cmd As New SqlClient.SqlCommand
+                cmd.CommandText = "SELECT Max(Gymnast_ID) AS MaxID FROM GYMNAST"
+                cmd.CommandType = CommandType.Text
+                'Use same connection string with scoreTable adapter
+                cmd.Connection = Me.SCORETableAdapter.Connection
+                ' The adapter's connection is closed outside its own fills, so it is opened only
+                ' for this query and closed right after.
+                cmd.Connection.Open()
+                ' The maximum comes from the database, not from loaded rows, so it also counts
+                ' gymnasts hidden by a name search. Example: if the largest Gymnast_ID is 41, the
+                ' text box shows 42.
+                Dim IntId = CInt(cmd.ExecuteScalar + 1)
+                cmd.Connection.Close()
+                'Place text into text box based on increment while adding
+                Me.Gymnast_IDTextBox.Text = IntId.ToString
+
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    'Populate the score ID automatically while adding
+    Private Sub SCOREBindingSource_CurrentItemChanged(sender As Object, e As EventArgs) Handles SCOREBindingSource.CurrentItemChanged
+        Try
+
+
+            Dim gr As Integer
+            'Index of the last row in the score grid
+            gr = Me.SCOREDataGridView.Rows.Count - 1
+            'If there is a row past the first and adding
+            If (gr > 0) And IsAdding = True Then
+                Dim cmd As New SqlClient.SqlCommand
+                'Retrieve the largest score ID and increment
+                cmd.CommandText = "SELECT Max(Score_ID) AS MaxID FROM SCORE"
+                cmd.CommandType = CommandType.Text
+                'Use same connection string with scoreTable adapter
+                cmd.Connection = Me.SCORETableAdapter.Connection
+                cmd.Connection.Open()
+                ' The grid column named Gymnast_ID is bound to Score_ID, so this ID goes into the
+                ' Score ID column. Example: if the largest Score_ID is 57, the last row gets 58.
+                Dim IntId = CInt(cmd.ExecuteScalar + 1)
+                cmd.Connection.Close()
+                'Place the incremented ID into the ID column of the last row
+                Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = IntId.ToString
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    'Set score adding function and increment 
+    Private Sub AddScore_Click(sender As Object, e As EventArgs) Handles AddScore.Click
+        'Prompt auto populate for adding
+        IsAdding = True
+        Try
+
+
+            Dim gr As Integer
+            'Index of the last row in the score grid
+            gr = Me.SCOREDataGridView.Rows.Count - 1
+            'If there is a row past the first and adding
+            If (gr > 0) And IsAdding = True Then
+                Dim cmd As New SqlClient.SqlCommand
+                'Retrieve the largest score ID and increment
+                cmd.CommandText = "SELECT Max(Score_ID) AS MaxID FROM SCORE"
+                cmd.CommandType = CommandType.Text
+                'Use same connection string with scoreTable adapter
+                cmd.Connection = Me.SCORETableAdapter.Connection
+                cmd.Connection.Open()
+                ' As in the score handler, the "Gymnast_ID" cell holds Score_ID.
+                i = CInt(cmd.ExecuteScalar + 1)
+                cmd.Connection.Close()
+                'Place the incremented ID into the ID column of the last row
+                Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = i.ToString
+                i += 1
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Household_IDTextBox_TextChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub FillByToolStripButton_Click(sender As Object, e As EventArgs) Handles FillByToolStripButton.Click
+        Try
+            ' ClearBeforeFill is True, so GYMNAST holds only the matches, and the score grid
+            ' follows the current gymnast through fk_GymnastID_Score.
+            Me.GYMNASTTableAdapter.FillBy(Me.SoltaBexDataSet.GYMNAST, Gymnast_FNameToolStripTextBox.Text)
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub FillBy1ToolStripButton_Click(sender As Object, e As EventArgs) Handles FillBy1ToolStripButton.Click
+        Try
+            ' Same as the first-name search, matching on last name.
+            Me.GYMNASTTableAdapter.FillBy1(Me.SoltaBexDataSet.GYMNAST, Gymnast_LNameToolStripTextBox.Text)
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub SCOREBindingSource_DataError(sender As Object, e As BindingManagerDataErrorEventArgs) Handles SCOREBindingSource.DataError
+        Try
+            Me.Validate()
+
+        Catch ex As Exception
+            MsgBox("Validation error. Please try again.")
+        End Try
+    End Sub
+    'Close button
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+End Class
