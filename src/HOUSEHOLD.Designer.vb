@@ -289,8 +289,8 @@ Partial Class HOUSEHOLD
         '
         'GYMNASTBindingSource
         '
-        Me.GYMNASTBindingSource.DataMember = "fk_HouseholdID"
         Me.GYMNASTBindingSource.DataSource = Me.HOUSEHOLDBindingSource
+        Me.GYMNASTBindingSource.DataMember = "fk_HouseholdID"
         '
         'MaskedTextBox1
         '

@@ -9,7 +9,11 @@ Public Class HOUSEHOLD
             Me.Validate()
             ' Validate and EndEdit push the focused box's pending text into the row; without them
             ' UpdateAll misses the last edit.
+            ' Mono's Validate and EndEdit leave the boxes' text out of the row; write it as .NET does.
+            For Each b As Binding In Me.HOUSEHOLDBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.HOUSEHOLDBindingSource.EndEdit()
+            ' Saved rows are no longer being added: the ID query would run on the saving connection.
+            IsAdding = False
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
 
         Catch ex As Exception
@@ -49,6 +53,15 @@ Public Class HOUSEHOLD
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
+        End If
+    End Sub
+
+    ' Mono's AddNew leaves the position on the old row, and its boxes refresh after CurrentItemChanged;
+    ' move to the new row as .NET does, then fill its ID box.
+    Private Sub HOUSEHOLDBindingSource_ListChanged(sender As Object, e As ComponentModel.ListChangedEventArgs) Handles HOUSEHOLDBindingSource.ListChanged
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then
+            Me.HOUSEHOLDBindingSource.Position = e.NewIndex
+            HOUSEHOLDBindingSource_CurrentItemChanged(sender, e)
         End If
     End Sub
 
