@@ -166,7 +166,7 @@ Partial Class GYMNAST_SCORE
         Me.TableAdapterManager.LEVEL_COACHTableAdapter = Nothing
         Me.TableAdapterManager.LEVELTableAdapter = Nothing
         Me.TableAdapterManager.PREV_EXPERIENCETableAdapter = Nothing
-        Me.TableAdapterManager.SCORETableAdapter = Nothing
+        Me.TableAdapterManager.SCORETableAdapter = Me.SCORETableAdapter
         Me.TableAdapterManager.SortedGymnastNameTableAdapter = Nothing
         Me.TableAdapterManager.SortedLevelTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = SoltaBex.SoltaBexDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
@@ -310,8 +310,8 @@ Partial Class GYMNAST_SCORE
         '
         'SCOREBindingSource
         '
-        Me.SCOREBindingSource.DataMember = "fk_GymnastID_Score"
         Me.SCOREBindingSource.DataSource = Me.GYMNASTBindingSource
+        Me.SCOREBindingSource.DataMember = "fk_GymnastID_Score"
         '
         'SCORETableAdapter
         '

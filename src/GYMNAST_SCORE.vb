@@ -10,9 +10,15 @@ Public Class GYMNAST_SCORE
             ' pushes the pending edit into the row; without them, UpdateAll would miss the last
             ' change.
             Me.Validate()
+            ' Mono's Validate and EndEdit leave the boxes' text and the grid's pending row out of
+            ' the table; write them as .NET does.
+            For Each b As Binding In Me.GYMNASTBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.GYMNASTBindingSource.EndEdit()
-            ' Only GYMNASTTableAdapter is set on the manager, so this writes gymnast rows; the
-            ' adapters left as Nothing are skipped.
+            Me.SCOREBindingSource.EndEdit()
+            ' Saved rows are no longer being added: the ID queries would run on the saving connection.
+            IsAdding = False
+            ' GYMNASTTableAdapter and SCORETableAdapter are set on the manager, so this writes
+            ' gymnasts and their scores; the adapters left as Nothing are skipped.
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
 
         Catch ex As Exception
@@ -28,11 +34,23 @@ Public Class GYMNAST_SCORE
         Me.SCORETableAdapter.Fill(Me.SoltaBexDataSet.SCORE)
         Me.SCORETableAdapter.Fill(Me.SoltaBexDataSet.SCORE)
         Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf AddNewItem_Added
+        ' Mono binds the grid's columns only when its data source is set, while the score list
+        ' still has no gymnast to follow; bind them again now that it has.
+        Me.SCOREDataGridView.DataSource = Nothing
+        Me.SCOREDataGridView.DataSource = Me.SCOREBindingSource
 
     End Sub
     'Prompt IsAdding as true
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         IsAdding = True
+    End Sub
+
+    ' Mono's AddNew leaves the position on the old row, and its boxes refresh after CurrentItemChanged;
+    ' once the navigator has added the row, move to it as .NET does and fill its ID box.
+    Private Sub AddNewItem_Added(sender As Object, e As EventArgs)
+        Me.GYMNASTBindingSource.MoveLast()
+        GYMNASTBindingSource_CurrentItemChanged(sender, e)
     End Sub
 
     Private Sub GYMNASTBindingSource_CurrentItemChanged(sender As Object, e As EventArgs) Handles GYMNASTBindingSource.CurrentItemChanged
@@ -50,7 +68,9 @@ Public Class GYMNAST_SCORE
                 ' The maximum comes from the database, not from loaded rows, so it also counts
                 ' gymnasts hidden by a name search. Example: if the largest Gymnast_ID is 41, the
                 ' text box shows 42.
-                Dim IntId = CInt(cmd.ExecuteScalar + 1)
+                Dim objMaxID As Object = cmd.ExecuteScalar
+                If IsDBNull(objMaxID) Then objMaxID = 0
+                Dim IntId = CInt(objMaxID + 1)
                 cmd.Connection.Close()
                 'Place text into text box based on increment while adding
                 Me.Gymnast_IDTextBox.Text = IntId.ToString
@@ -80,7 +100,9 @@ Public Class GYMNAST_SCORE
                 cmd.Connection.Open()
                 ' The grid column named Gymnast_ID is bound to Score_ID, so this ID goes into the
                 ' Score ID column. Example: if the largest Score_ID is 57, the last row gets 58.
-                Dim IntId = CInt(cmd.ExecuteScalar + 1)
+                Dim objMaxID As Object = cmd.ExecuteScalar
+                If IsDBNull(objMaxID) Then objMaxID = 0
+                Dim IntId = CInt(objMaxID + 1)
                 cmd.Connection.Close()
                 'Place the incremented ID into the ID column of the last row
                 Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = IntId.ToString
@@ -110,7 +132,9 @@ Public Class GYMNAST_SCORE
                 cmd.Connection = Me.SCORETableAdapter.Connection
                 cmd.Connection.Open()
                 ' As in the score handler, the "Gymnast_ID" cell holds Score_ID.
-                i = CInt(cmd.ExecuteScalar + 1)
+                Dim objMaxID As Object = cmd.ExecuteScalar
+                If IsDBNull(objMaxID) Then objMaxID = 0
+                i = CInt(objMaxID + 1)
                 cmd.Connection.Close()
                 'Place the incremented ID into the ID column of the last row
                 Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = i.ToString
@@ -141,6 +165,13 @@ Public Class GYMNAST_SCORE
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    ' Mono's combo box cells show their value; show the gymnast's full name, as .NET does.
+    Private Sub SCOREDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles SCOREDataGridView.CellFormatting
+        If e.ColumnIndex <> Me.DataGridViewTextBoxColumn2.Index OrElse IsDBNull(e.Value) OrElse e.Value Is Nothing Then Return
+        Dim gymnast = Me.SoltaBexDataSet.GYMNAST.Rows.Find(e.Value)
+        If gymnast IsNot Nothing Then e.Value = gymnast("Gymnast_FullName")
     End Sub
 
     Private Sub SCOREBindingSource_DataError(sender As Object, e As BindingManagerDataErrorEventArgs) Handles SCOREBindingSource.DataError

@@ -24,6 +24,7 @@ Public Class HOUSEHOLD
     Private Sub HOUSEHOLD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
         Me.HOUSEHOLDTableAdapter.Fill(Me.SoltaBexDataSet.HOUSEHOLD)
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf AddNewItem_Added
 
     End Sub
 
@@ -57,12 +58,10 @@ Public Class HOUSEHOLD
     End Sub
 
     ' Mono's AddNew leaves the position on the old row, and its boxes refresh after CurrentItemChanged;
-    ' move to the new row as .NET does, then fill its ID box.
-    Private Sub HOUSEHOLDBindingSource_ListChanged(sender As Object, e As ComponentModel.ListChangedEventArgs) Handles HOUSEHOLDBindingSource.ListChanged
-        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then
-            Me.HOUSEHOLDBindingSource.Position = e.NewIndex
-            HOUSEHOLDBindingSource_CurrentItemChanged(sender, e)
-        End If
+    ' once the navigator has added the row, move to it as .NET does and fill its ID box.
+    Private Sub AddNewItem_Added(sender As Object, e As EventArgs)
+        Me.HOUSEHOLDBindingSource.MoveLast()
+        HOUSEHOLDBindingSource_CurrentItemChanged(sender, e)
     End Sub
 
     Private Sub FillByToolStripButton_Click(sender As Object, e As EventArgs) Handles FillByToolStripButton.Click
