@@ -1,0 +1,74 @@
+Public Class GymnastScoreTests
+
+    <Fact>
+    Public Sub BrowsesGymnastsWithTheirScoresAndSearchesByName()
+        Db.Reset()
+        Db.SeedGymnast(1, "Amy", "Jones")
+        Db.SeedGymnast(2, "Bea", "Smith")
+        Db.SeedScore(1, "VT", 9.5D, New Date(2024, 3, 1))
+        Db.SeedScore(2, "UB", 8.75D, New Date(2024, 3, 2))
+        Db.SeedScore(2, "BB", 9.1D, New Date(2024, 3, 3))
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New GYMNAST_SCORE())
+                       Assert.Equal("1", form.Gymnast_IDTextBox.Text)
+                       Assert.Equal(1, form.SCOREBindingSource.Count)
+                       Dim row = form.SCOREDataGridView.Rows(0)
+                       Assert.Equal("Amy Jones", row.Cells("DataGridViewTextBoxColumn2").FormattedValue)
+                       Assert.Equal("VT", row.Cells("DataGridViewTextBoxColumn3").FormattedValue)
+
+                       form.BindingNavigatorMoveNextItem.PerformClick()
+                       Assert.Equal("Bea", form.Gymnast_FNameTextBox.Text)
+                       Assert.Equal(2, form.SCOREBindingSource.Count)
+
+                       form.Gymnast_FNameToolStripTextBox.Text = "Bea"
+                       form.FillByToolStripButton.PerformClick()
+                       Assert.Equal(1, form.GYMNASTBindingSource.Count)
+                       Assert.Equal("2", form.Gymnast_IDTextBox.Text)
+                       form.Gymnast_LNameToolStripTextBox.Text = "Jones"
+                       form.FillBy1ToolStripButton.PerformClick()
+                       Assert.Equal(1, form.GYMNASTBindingSource.Count)
+                       Assert.Equal("1", form.Gymnast_IDTextBox.Text)
+                       Assert.Empty(boxes.Texts)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstGymnastGetsIdOneAndIsSaved()
+        Db.Reset()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New GYMNAST_SCORE())
+                       form.BindingNavigatorAddNewItem.PerformClick()
+                       Assert.Equal("1", form.Gymnast_IDTextBox.Text)
+                       form.Gymnast_FNameTextBox.Text = "Cal"
+                       form.Gymnast_LNameTextBox.Text = "Lee"
+                       form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       Assert.Empty(boxes.Texts)
+                   End Using
+               End Sub)
+        Assert.Equal("Cal", Db.Scalar("SELECT Gymnast_FName FROM GYMNAST WHERE Gymnast_ID = 1 AND Gymnast_LName = 'Lee'"))
+    End Sub
+
+    <Fact>
+    Public Sub AScoreAddedInTheGridIsSavedAndThereWhenTheFormOpensAgain()
+        Db.Reset()
+        Db.SeedGymnast(1, "Amy", "Jones")
+        Db.SeedScore(1, "VT", 9.5D, New Date(2024, 3, 1))
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New GYMNAST_SCORE())
+                       ' The row that typing into the grid's new row adds to the gymnast's scores.
+                       form.SoltaBexDataSet.SCORE.Rows.Add(Nothing, 1, "FX", 9.65D, "new routine", "clean landing", New Date(2024, 4, 5))
+                       form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       Assert.Empty(boxes.Texts)
+                   End Using
+               End Sub)
+        Ui.Run(Sub()
+                   Dim form = Ui.Open(New GYMNAST_SCORE())
+                   Assert.Equal(2, form.SCOREBindingSource.Count)
+                   Assert.Equal("FX", form.SCOREDataGridView.Rows(1).Cells("DataGridViewTextBoxColumn3").FormattedValue)
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,42 @@
+Public Class HouseholdTests
+
+    <Fact>
+    Public Sub LoadsMovesAddsSavesAndSearchesHouseholds()
+        Db.Reset()
+        Db.SeedGymnast(7, "Amy", "Jones")
+        Db.Exec("INSERT INTO HOUSEHOLD (Household_ID, Household_LName) VALUES (9, 'Brown')")
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New HOUSEHOLD())
+                       Assert.Equal("7", form.Household_IDTextBox.Text)
+                       Assert.Equal(1, form.GYMNASTBindingSource.Count)
+                       form.BindingNavigatorMoveNextItem.PerformClick()
+                       Assert.Equal("Brown", form.Household_LNameTextBox.Text)
+                       Assert.Equal(0, form.GYMNASTBindingSource.Count)
+
+                       form.BindingNavigatorAddNewItem.PerformClick()
+                       Assert.Equal("10", form.Household_IDTextBox.Text)
+                       form.Household_LNameTextBox.Text = "Smith"
+                       form.Household_EmailTextBox.Text = "smith@example.com"
+                       form.HOUSEHOLDBindingNavigatorSaveItem.PerformClick()
+                       Assert.Equal("smith@example.com", Db.Scalar("SELECT Household_Email FROM HOUSEHOLD WHERE Household_ID = 10 AND Household_LName = 'Smith'"))
+
+                       form.Household_LNameToolStripTextBox.Text = "Smith"
+                       form.FillByToolStripButton.PerformClick()
+                       Assert.Equal(1, form.HOUSEHOLDBindingSource.Count)
+                       Assert.Equal("10", form.Household_IDTextBox.Text)
+                       Assert.Empty(boxes.Texts)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstHouseholdGetsNumberOne()
+        Db.Reset()
+        Ui.Run(Sub()
+                   Dim form = Ui.Open(New HOUSEHOLD())
+                   form.BindingNavigatorAddNewItem.PerformClick()
+                   Assert.Equal("1", form.Household_IDTextBox.Text)
+               End Sub)
+    End Sub
+End Class
