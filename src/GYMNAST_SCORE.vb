@@ -14,6 +14,7 @@ Public Class GYMNAST_SCORE
             ' the table; write them as .NET does.
             For Each b As Binding In Me.GYMNASTBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.GYMNASTBindingSource.EndEdit()
+            Me.SCOREDataGridView.EndEdit()
             Me.SCOREBindingSource.EndEdit()
             ' Saved rows are no longer being added: the ID queries would run on the saving connection.
             IsAdding = False

@@ -4,6 +4,8 @@ Public Class LEVEL
         ' Validate and EndEdit commit the grid's pending cell edit to the row; otherwise UpdateAll
         ' misses it.
         Me.Validate()
+        ' Mono's Validate leaves the cell being edited out of the row; end its edit as .NET does.
+        Me.LEVELDataGridView.EndEdit()
         Me.LEVELBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
 
