@@ -193,15 +193,16 @@ Friend Class TdsSession
                 cmd.CommandText = Rewrite(sql)
                 cmd.Parameters.AddRange(parameters)
                 Using reader = cmd.ExecuteReader()
-                    Dim counted = 0
+                    ' -1 until a statement that writes has run, as SQLite counts them.
+                    Dim counted = -1
                     Do
                         If reader.RecordsAffected > counted Then
-                            Done(doneToken, DoneMore Or DoneCount, 0, reader.RecordsAffected - counted)
+                            Done(doneToken, DoneMore Or DoneCount, 0, reader.RecordsAffected - Math.Max(counted, 0))
                             counted = reader.RecordsAffected
                         End If
                         If reader.FieldCount > 0 Then ResultSet(reader, doneToken)
                     Loop While reader.NextResult()
-                    If reader.RecordsAffected > counted Then Done(doneToken, DoneMore Or DoneCount, 0, reader.RecordsAffected - counted)
+                    If reader.RecordsAffected > counted Then Done(doneToken, DoneMore Or DoneCount, 0, reader.RecordsAffected - Math.Max(counted, 0))
                 End Using
             End Using
             Return True
