@@ -7,6 +7,9 @@ Public Class GymnastSearch
         Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
         Me.EVENTTableAdapter.Fill(Me.SoltaBexDataSet._EVENT)
         Me.LEVELTableAdapter.Fill(Me.SoltaBexDataSet.LEVEL)
+        ' Mono's combo boxes lose their selection when their lists fill, though they show the first
+        ' item; select each list's current item again, as .NET does.
+        For Each box In {cboLevel, cboName, cboEvent} : box.SelectedIndex = CType(box.DataSource, BindingSource).Position : Next
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click

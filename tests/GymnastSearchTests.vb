@@ -30,6 +30,7 @@ Public Class GymnastSearchTests
                        Dim form = Ui.Open(New GymnastSearch())
                        Assert.Equal({"2", "4"}, form.cboLevel.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("Level_Number"))))
                        Assert.Equal({"Amy Jones", "Bea Smith"}, form.cboName.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("Gymnast_FullName"))))
+                       Assert.Equal({"2", "Amy Jones", "VT"}, {CStr(form.cboLevel.SelectedValue), CStr(form.cboName.SelectedValue), CStr(form.cboEvent.SelectedValue)})
 
                        Search(form, "VT")
                        Assert.Equal(3, form.SearchResultsDataGridView.Rows.Count)
