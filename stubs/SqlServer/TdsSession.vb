@@ -222,6 +222,8 @@ Friend Class TdsSession
         Loop
         Dim schema = reader.GetSchemaTable()
         Dim types(reader.FieldCount - 1) As String
+        Dim kinds(reader.FieldCount - 1) As String
+        Dim scales(reader.FieldCount - 1) As Integer
         Dim meta As New MemoryStream()
         Dim w As New BinaryWriter(meta)
         w.Write(CUShort(reader.FieldCount))
@@ -234,6 +236,8 @@ Friend Class TdsSession
             w.Write(0UI)
             w.Write(CUShort(1))
             WriteTypeInfo(w, types(i))
+            kinds(i) = Kind(types(i))
+            scales(i) = If(Sizes(types(i)).Length > 1, Sizes(types(i))(1), 0)
             WriteBVarchar(w, reader.GetName(i))
         Next
         Token(&H81, meta.ToArray())
@@ -241,7 +245,7 @@ Friend Class TdsSession
             Dim data As New MemoryStream()
             Dim rw As New BinaryWriter(data)
             For i = 0 To row.Length - 1
-                WriteValue(rw, types(i), row(i))
+                WriteValue(rw, kinds(i), scales(i), row(i))
             Next
             Token(&HD1, data.ToArray())
         Next
@@ -299,16 +303,17 @@ Friend Class TdsSession
         End Select
     End Sub
 
-    Private Shared Sub WriteValue(w As BinaryWriter, type As String, value As Object)
+    ''' <summary>Writes one row value of a column of that Kind (and decimal scale).</summary>
+    Private Shared Sub WriteValue(w As BinaryWriter, kind As String, scale As Integer, value As Object)
         Dim isNull = value Is Nothing OrElse TypeOf value Is DBNull
-        Select Case Kind(type)
+        Select Case kind
             Case "INT", "BIGINT", "BIT", "FLOAT", "DATE", "DATETIME", "DECIMAL"
                 If isNull Then
                     w.Write(CByte(0))
                     Return
                 End If
         End Select
-        Select Case Kind(type)
+        Select Case kind
             Case "INT"
                 w.Write(CByte(4))
                 w.Write(Convert.ToInt32(value, CultureInfo.InvariantCulture))
@@ -330,7 +335,6 @@ Friend Class TdsSession
                 w.Write((d.Date - DateTimeBase).Days)
                 w.Write(CUInt(Math.Round(d.TimeOfDay.TotalMilliseconds * 0.3)))
             Case "DECIMAL"
-                Dim scale = If(Sizes(type).Length > 1, Sizes(type)(1), 0)
                 Dim d = Convert.ToDecimal(value, CultureInfo.InvariantCulture)
                 Dim bits = Decimal.GetBits(Decimal.Round(Math.Abs(d) * CDec(Math.Pow(10, scale)), 0))
                 w.Write(CByte(17))
