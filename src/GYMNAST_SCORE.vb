@@ -36,6 +36,9 @@ Public Class GYMNAST_SCORE
         Me.SCORETableAdapter.Fill(Me.SoltaBexDataSet.SCORE)
         Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
         AddHandler BindingNavigatorAddNewItem.Click, AddressOf AddNewItem_Added
+        ' Mono sizes a tool strip's text box to its text, so an empty one has no width; give them one.
+        Me.Gymnast_FNameToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
+        Me.Gymnast_LNameToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         ' Mono binds the grid's columns only when its data source is set, while the score list
         ' still has no gymnast to follow; bind them again now that it has.
         Me.SCOREDataGridView.DataSource = Nothing

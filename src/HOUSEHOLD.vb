@@ -25,6 +25,8 @@ Public Class HOUSEHOLD
         Me.GYMNASTTableAdapter.Fill(Me.SoltaBexDataSet.GYMNAST)
         Me.HOUSEHOLDTableAdapter.Fill(Me.SoltaBexDataSet.HOUSEHOLD)
         AddHandler BindingNavigatorAddNewItem.Click, AddressOf AddNewItem_Added
+        ' Mono sizes a tool strip's text box to its text, so an empty one has no width; give it one.
+        Me.Household_LNameToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
 
     End Sub
 

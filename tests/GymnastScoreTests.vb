@@ -11,6 +11,8 @@ Public Class GymnastScoreTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim form = Ui.Open(New GYMNAST_SCORE())
+                       Assert.True(form.Gymnast_FNameToolStripTextBox.Width >= 100, "the empty first-name box has no room to type in")
+                       Assert.True(form.Gymnast_LNameToolStripTextBox.Width >= 100, "the empty last-name box has no room to type in")
                        Assert.Equal("1", form.Gymnast_IDTextBox.Text)
                        Assert.Equal(1, form.SCOREBindingSource.Count)
                        Dim row = form.SCOREDataGridView.Rows(0)

@@ -8,6 +8,7 @@ Public Class HouseholdTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim form = Ui.Open(New HOUSEHOLD())
+                       Assert.True(form.Household_LNameToolStripTextBox.Width >= 100, "the empty search box has no room to type in")
                        Assert.Equal("7", form.Household_IDTextBox.Text)
                        Assert.Equal(1, form.GYMNASTBindingSource.Count)
                        form.BindingNavigatorMoveNextItem.PerformClick()
