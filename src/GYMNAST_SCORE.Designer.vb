@@ -420,6 +420,7 @@ Partial Class GYMNAST_SCORE
         '
         'ComboBox1
         '
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GYMNASTBindingSource, "Household_ID", True))
         Me.ComboBox1.DataSource = Me.HOUSEHOLDBindingSource
         Me.ComboBox1.DisplayMember = "Household_LName"
         Me.ComboBox1.FormattingEnabled = True

@@ -52,7 +52,10 @@ Public Class GYMNAST_SCORE
 
     ' Mono's AddNew leaves the position on the old row, and its boxes refresh after CurrentItemChanged;
     ' once the navigator has added the row, move to it as .NET does and fill its ID box.
+    ' Mono can't push the new row's empty birth date into the date picker; keep the date the picker
+    ' shows, which .NET saves with the row.
     Private Sub AddNewItem_Added(sender As Object, e As EventArgs)
+        Me.GYMNASTBindingSource(Me.GYMNASTBindingSource.Count - 1)("Gymnast_DoB") = Me.Gymnast_DoBDateTimePicker.Value
         Me.GYMNASTBindingSource.MoveLast()
         GYMNASTBindingSource_CurrentItemChanged(sender, e)
     End Sub

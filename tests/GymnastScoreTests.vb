@@ -37,8 +37,9 @@ Public Class GymnastScoreTests
     End Sub
 
     <Fact>
-    Public Sub TheFirstGymnastGetsIdOneAndIsSaved()
+    Public Sub GymnastsAddedOneAfterTheOtherAreNumberedAndSavedWithTheirHouseholdsAndDates()
         Db.Reset()
+        Db.Exec("INSERT INTO HOUSEHOLD (Household_ID, Household_LName) VALUES (1, 'Jones'), (2, 'Brown')")
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim form = Ui.Open(New GYMNAST_SCORE())
@@ -46,11 +47,24 @@ Public Class GymnastScoreTests
                        Assert.Equal("1", form.Gymnast_IDTextBox.Text)
                        form.Gymnast_FNameTextBox.Text = "Cal"
                        form.Gymnast_LNameTextBox.Text = "Lee"
+                       form.ComboBox1.SelectedIndex = 1
                        form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+
+                       ' The second Add New moves off a saved gymnast, whose date the picker shows.
+                       form.BindingNavigatorAddNewItem.PerformClick()
+                       Assert.Equal("2", form.Gymnast_IDTextBox.Text)
+                       form.Gymnast_FNameTextBox.Text = "Dee"
+                       form.Gymnast_LNameTextBox.Text = "Ray"
+                       form.Gymnast_DoBDateTimePicker.Value = New Date(2013, 6, 7)
+                       form.ComboBox1.SelectedIndex = 0
+                       form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       form.BindingNavigatorMoveFirstItem.PerformClick()
+                       Assert.Equal(2, form.ComboBox1.SelectedValue)
                        Assert.Empty(boxes.Texts)
                    End Using
                End Sub)
-        Assert.Equal("Cal", Db.Scalar("SELECT Gymnast_FName FROM GYMNAST WHERE Gymnast_ID = 1 AND Gymnast_LName = 'Lee'"))
+        Assert.Equal(1, Db.Scalar("SELECT COUNT(*) FROM GYMNAST WHERE Gymnast_ID = 1 AND Gymnast_FName = 'Cal' AND Household_ID = 2"))
+        Assert.Equal(New Date(2013, 6, 7), Db.Scalar("SELECT Gymnast_DoB FROM GYMNAST WHERE Gymnast_ID = 2 AND Gymnast_FName = 'Dee' AND Household_ID = 1"))
     End Sub
 
     <Fact>
