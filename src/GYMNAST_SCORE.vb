@@ -21,6 +21,8 @@ Public Class GYMNAST_SCORE
             ' GYMNASTTableAdapter and SCORETableAdapter are set on the manager, so this writes
             ' gymnasts and their scores; the adapters left as Nothing are skipped.
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
+            ' Mono's grid shows a gymnast's first score twice once it is committed; show the scores again.
+            Me.SCOREBindingSource.ResetBindings(False)
 
         Catch ex As Exception
             MsgBox("Validation Error. Please try again.", , "Error")
@@ -43,6 +45,9 @@ Public Class GYMNAST_SCORE
         ' still has no gymnast to follow; bind them again now that it has.
         Me.SCOREDataGridView.DataSource = Nothing
         Me.SCOREDataGridView.DataSource = Me.SCOREBindingSource
+        ' Mono's grid adds its new row twice when the user enters it, and the second add fails on the
+        ' first row's empty Score; there Add Score adds the row the user types into.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.SCOREDataGridView.AllowUserToAddRows = False
 
     End Sub
     'Prompt IsAdding as true
@@ -124,7 +129,9 @@ Public Class GYMNAST_SCORE
         'Prompt auto populate for adding
         IsAdding = True
         Try
-
+            ' Where the grid can't add rows (Mono, see Load), add the row here; adding commits the row
+            ' before it, which Mono's grid shows twice if it was the gymnast's first, so show them again.
+            If Not Me.SCOREDataGridView.AllowUserToAddRows Then Me.SCOREBindingSource.AddNew() : Me.SCOREBindingSource.ResetBindings(False)
 
             Dim gr As Integer
             'Index of the last row in the score grid

@@ -71,20 +71,47 @@ Public Class GymnastScoreTests
     Public Sub AScoreAddedInTheGridIsSavedAndThereWhenTheFormOpensAgain()
         Db.Reset()
         Db.SeedGymnast(1, "Amy", "Jones")
-        Db.SeedScore(1, "VT", 9.5D, New Date(2024, 3, 1))
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim form = Ui.Open(New GYMNAST_SCORE())
-                       ' The row that typing into the grid's new row adds to the gymnast's scores.
-                       form.SoltaBexDataSet.SCORE.Rows.Add(Nothing, 1, "FX", 9.65D, "new routine", "clean landing", New Date(2024, 4, 5))
+                       TypeScore(form, 9.65D)
                        form.GYMNASTBindingNavigatorSaveItem.PerformClick()
                        Assert.Empty(boxes.Texts)
+                       Assert.Equal(1, form.SCOREDataGridView.Rows.Count)
                    End Using
                End Sub)
+        Assert.Equal(1, Db.Scalar("SELECT Gymnast_ID FROM SCORE WHERE Event_ID = 'FX' AND Routine_Feedback = 'clean landing'"))
         Ui.Run(Sub()
                    Dim form = Ui.Open(New GYMNAST_SCORE())
-                   Assert.Equal(2, form.SCOREBindingSource.Count)
-                   Assert.Equal("FX", form.SCOREDataGridView.Rows(1).Cells("DataGridViewTextBoxColumn3").FormattedValue)
+                   Assert.Equal(1, form.SCOREBindingSource.Count)
+                   Assert.Equal("FX", form.SCOREDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn3").FormattedValue)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScoreWithoutAScoreValueIsNotSaved()
+        Db.Reset()
+        Db.SeedGymnast(1, "Amy", "Jones")
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New GYMNAST_SCORE())
+                       TypeScore(form, DBNull.Value)
+                       form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       Ui.Pump()
+                       Assert.Equal({"Validation Error. Please try again."}, boxes.Texts)
+                   End Using
+               End Sub)
+        Assert.Equal(0, Db.Scalar("SELECT COUNT(*) FROM SCORE"))
+    End Sub
+
+    ''' <summary>Clicks Add Score and types a floor routine into the row it adds.</summary>
+    Private Sub TypeScore(form As GYMNAST_SCORE, score As Object)
+        form.AddScore.PerformClick()
+        Dim row = form.SCOREDataGridView.Rows(form.SCOREDataGridView.Rows.Count - 1)
+        row.Cells("DataGridViewTextBoxColumn7").Value = New Date(2024, 4, 5)
+        row.Cells("DataGridViewTextBoxColumn3").Value = "FX"
+        row.Cells("DataGridViewTextBoxColumn4").Value = score
+        row.Cells("DataGridViewTextBoxColumn5").Value = "new routine"
+        row.Cells("DataGridViewTextBoxColumn6").Value = "clean landing"
     End Sub
 End Class
