@@ -21,8 +21,10 @@ Public Class GYMNAST_SCORE
             ' GYMNASTTableAdapter and SCORETableAdapter are set on the manager, so this writes
             ' gymnasts and their scores; the adapters left as Nothing are skipped.
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
-            ' Mono's grid shows a gymnast's first score twice once it is committed; show the scores again.
-            Me.SCOREBindingSource.ResetBindings(False)
+            ' Mono's grid shows a gymnast's first score twice once it is committed, and keeps the
+            ' columns of a new gymnast's empty score list once it is saved; bind it again.
+            Me.SCOREDataGridView.DataSource = Nothing
+            Me.SCOREDataGridView.DataSource = Me.SCOREBindingSource
 
         Catch ex As Exception
             MsgBox("Validation Error. Please try again.", , "Error")

@@ -49,6 +49,9 @@ Public Class GymnastScoreTests
                        form.Gymnast_LNameTextBox.Text = "Lee"
                        form.ComboBox1.SelectedIndex = 1
                        form.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       ' A score for the gymnast just saved goes into the rows the grid now shows.
+                       TypeScore(form, 9.65D)
+                       form.GYMNASTBindingNavigatorSaveItem.PerformClick()
 
                        ' The second Add New moves off a saved gymnast, whose date the picker shows.
                        form.BindingNavigatorAddNewItem.PerformClick()
@@ -65,6 +68,7 @@ Public Class GymnastScoreTests
                End Sub)
         Assert.Equal(1, Db.Scalar("SELECT COUNT(*) FROM GYMNAST WHERE Gymnast_ID = 1 AND Gymnast_FName = 'Cal' AND Household_ID = 2"))
         Assert.Equal(New Date(2013, 6, 7), Db.Scalar("SELECT Gymnast_DoB FROM GYMNAST WHERE Gymnast_ID = 2 AND Gymnast_FName = 'Dee' AND Household_ID = 1"))
+        Assert.Equal(1, Db.Scalar("SELECT Gymnast_ID FROM SCORE WHERE Score = 9.65 AND Routine_Feedback = 'clean landing'"))
     End Sub
 
     <Fact>
