@@ -32,6 +32,38 @@ Public Class HouseholdTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyRequiredNameIsRefusedUntilItIsTypedAndAnEmptyOptionalBoxIsSavedAsNull()
+        Db.Reset()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim form = Ui.Open(New HOUSEHOLD())
+                       form.HOUSEHOLDBindingNavigatorSaveItem.PerformClick()
+                       form.BindingNavigatorAddNewItem.PerformClick()
+                       form.HOUSEHOLDBindingNavigatorSaveItem.PerformClick()
+                       Ui.Pump()
+                       Assert.Equal({"Validation Error. Please try again."}, boxes.Texts)
+                       Assert.Equal(0, Db.Scalar("SELECT COUNT(*) FROM HOUSEHOLD"))
+                       form.Household_LNameTextBox.Text = "Smith"
+                       form.HOUSEHOLDBindingNavigatorSaveItem.PerformClick()
+
+                       Dim gymnasts = Ui.Open(New GYMNAST_SCORE())
+                       gymnasts.BindingNavigatorAddNewItem.PerformClick()
+                       gymnasts.Gymnast_LNameTextBox.Text = "Lee"
+                       gymnasts.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       Ui.Pump()
+                       Assert.Equal(2, boxes.Texts.Count)
+                       Assert.Equal(0, Db.Scalar("SELECT COUNT(*) FROM GYMNAST"))
+                       gymnasts.Gymnast_FNameTextBox.Text = "Cal"
+                       gymnasts.GYMNASTBindingNavigatorSaveItem.PerformClick()
+                       Ui.Pump()
+                       Assert.Equal(2, boxes.Texts.Count)
+                   End Using
+               End Sub)
+        Assert.Equal(1, Db.Scalar("SELECT COUNT(*) FROM HOUSEHOLD WHERE Household_LName = 'Smith' AND Household_Email IS NULL AND Household_Primary_Contact IS NULL"))
+        Assert.Equal(1, Db.Scalar("SELECT COUNT(*) FROM GYMNAST WHERE Gymnast_FName = 'Cal' AND Gymnast_LName = 'Lee'"))
+    End Sub
+
+    <Fact>
     Public Sub TheFirstHouseholdGetsNumberOne()
         Db.Reset()
         Ui.Run(Sub()
