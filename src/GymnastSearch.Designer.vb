@@ -134,7 +134,7 @@ Partial Class GymnastSearch
         'dtBegDate
         '
         Me.dtBegDate.Location = New System.Drawing.Point(420, 102)
-        Me.dtBegDate.MaxDate = New Date(2020, 5, 12, 0, 0, 0, 0)
+        Me.dtBegDate.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.dtBegDate.Name = "dtBegDate"
         Me.dtBegDate.Size = New System.Drawing.Size(197, 20)
         Me.dtBegDate.TabIndex = 5
@@ -143,7 +143,7 @@ Partial Class GymnastSearch
         'dtEndDate
         '
         Me.dtEndDate.Location = New System.Drawing.Point(420, 140)
-        Me.dtEndDate.MaxDate = New Date(2020, 5, 12, 0, 0, 0, 0)
+        Me.dtEndDate.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.dtEndDate.Name = "dtEndDate"
         Me.dtEndDate.Size = New System.Drawing.Size(197, 20)
         Me.dtEndDate.TabIndex = 6

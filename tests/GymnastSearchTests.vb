@@ -4,20 +4,21 @@ Public Class GymnastSearchTests
         Db.Reset()
         Db.SeedGymnast(1, "Amy", "Jones", "L4", 4)
         Db.SeedGymnast(2, "Bea", "Smith", "L2", 2)
-        Db.SeedScore(1, "VT", 9.7D, New Date(2019, 3, 1))
-        Db.SeedScore(1, "VT", 9.5D, New Date(2019, 3, 10))
-        Db.SeedScore(1, "VT", 9.0D, New Date(2019, 3, 31))
-        Db.SeedScore(1, "VT", 9.9D, New Date(2019, 4, 1))
-        Db.SeedScore(1, "UB", 9.5D, New Date(2019, 3, 5))
-        Db.SeedScore(2, "VT", 9.6D, New Date(2019, 3, 2))
+        Db.SeedScore(1, "VT", 9.7D, New Date(2024, 3, 1))
+        Db.SeedScore(1, "VT", 9.5D, New Date(2024, 3, 10))
+        Db.SeedScore(1, "VT", 9.0D, New Date(2024, 3, 31))
+        Db.SeedScore(1, "VT", 9.9D, New Date(2024, 4, 1))
+        Db.SeedScore(1, "UB", 9.5D, New Date(2024, 3, 5))
+        Db.SeedScore(2, "VT", 9.6D, New Date(2024, 3, 2))
     End Sub
 
+    ' The dates are later than the pickers' first upper limit.
     Private Shared Function Search(form As GymnastSearch, eventId As String) As GymnastSearch
         form.cboLevel.SelectedValue = 4
         form.cboName.SelectedValue = "Amy Jones"
         form.cboEvent.SelectedValue = eventId
-        form.dtBegDate.Value = New Date(2019, 3, 1)
-        form.dtEndDate.Value = New Date(2019, 3, 31)
+        form.dtBegDate.Value = New Date(2024, 3, 1)
+        form.dtEndDate.Value = New Date(2024, 3, 31)
         form.btnSearch.PerformClick()
         Return form
     End Function
