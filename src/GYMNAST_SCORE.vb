@@ -70,6 +70,8 @@ Public Class GYMNAST_SCORE
         Me.GYMNASTBindingSource(Me.GYMNASTBindingSource.Count - 1)("Gymnast_DoB") = Me.Gymnast_DoBDateTimePicker.Value
         Me.GYMNASTBindingSource.MoveLast()
         GYMNASTBindingSource_CurrentItemChanged(sender, e)
+        ' The new row is numbered; moving off it or editing another gymnast is no longer adding.
+        IsAdding = False
     End Sub
 
     Private Sub GYMNASTBindingSource_CurrentItemChanged(sender As Object, e As EventArgs) Handles GYMNASTBindingSource.CurrentItemChanged
@@ -164,6 +166,8 @@ Public Class GYMNAST_SCORE
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        ' The row is added; later moves and edits in the grid are not adds.
+        IsAdding = False
     End Sub
 
     Private Sub Household_IDTextBox_TextChanged(sender As Object, e As EventArgs)

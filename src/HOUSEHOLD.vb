@@ -69,6 +69,8 @@ Public Class HOUSEHOLD
     Private Sub AddNewItem_Added(sender As Object, e As EventArgs)
         Me.HOUSEHOLDBindingSource.MoveLast()
         HOUSEHOLDBindingSource_CurrentItemChanged(sender, e)
+        ' The new row is numbered; moving off it or searching is no longer adding.
+        IsAdding = False
     End Sub
 
     Private Sub FillByToolStripButton_Click(sender As Object, e As EventArgs) Handles FillByToolStripButton.Click

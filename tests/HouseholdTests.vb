@@ -22,6 +22,8 @@ Public Class HouseholdTests
                        form.HOUSEHOLDBindingNavigatorSaveItem.PerformClick()
                        Assert.Equal("smith@example.com", Db.Scalar("SELECT Household_Email FROM HOUSEHOLD WHERE Household_ID = 10 AND Household_LName = 'Smith'"))
 
+                       ' A search after Add New finds saved households, with no ID query on the search's connection.
+                       form.BindingNavigatorAddNewItem.PerformClick()
                        form.Household_LNameToolStripTextBox.Text = "Smith"
                        form.FillByToolStripButton.PerformClick()
                        Assert.Equal(1, form.HOUSEHOLDBindingSource.Count)
