@@ -302,7 +302,7 @@ Partial Class GYMNAST_SCORE
         '
         Me.Gymnast_DoBDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.GYMNASTBindingSource, "Gymnast_DoB", True))
         Me.Gymnast_DoBDateTimePicker.Location = New System.Drawing.Point(177, 278)
-        Me.Gymnast_DoBDateTimePicker.MaxDate = New Date(2020, 5, 12, 0, 0, 0, 0)
+        Me.Gymnast_DoBDateTimePicker.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.Gymnast_DoBDateTimePicker.Name = "Gymnast_DoBDateTimePicker"
         Me.Gymnast_DoBDateTimePicker.Size = New System.Drawing.Size(200, 20)
         Me.Gymnast_DoBDateTimePicker.TabIndex = 10

@@ -58,7 +58,7 @@ Public Class GymnastScoreTests
                        Assert.Equal("2", form.Gymnast_IDTextBox.Text)
                        form.Gymnast_FNameTextBox.Text = "Dee"
                        form.Gymnast_LNameTextBox.Text = "Ray"
-                       form.Gymnast_DoBDateTimePicker.Value = New Date(2013, 6, 7)
+                       form.Gymnast_DoBDateTimePicker.Value = New Date(2021, 6, 7)
                        form.ComboBox1.SelectedIndex = 0
                        form.GYMNASTBindingNavigatorSaveItem.PerformClick()
                        form.BindingNavigatorMoveFirstItem.PerformClick()
@@ -67,7 +67,7 @@ Public Class GymnastScoreTests
                    End Using
                End Sub)
         Assert.Equal(1, Db.Scalar("SELECT COUNT(*) FROM GYMNAST WHERE Gymnast_ID = 1 AND Gymnast_FName = 'Cal' AND Household_ID = 2"))
-        Assert.Equal(New Date(2013, 6, 7), Db.Scalar("SELECT Gymnast_DoB FROM GYMNAST WHERE Gymnast_ID = 2 AND Gymnast_FName = 'Dee' AND Household_ID = 1"))
+        Assert.Equal(New Date(2021, 6, 7), Db.Scalar("SELECT Gymnast_DoB FROM GYMNAST WHERE Gymnast_ID = 2 AND Gymnast_FName = 'Dee' AND Household_ID = 1"))
         Assert.Equal(1, Db.Scalar("SELECT Gymnast_ID FROM SCORE WHERE Score = 9.65 AND Routine_Feedback = 'clean landing'"))
     End Sub
 
