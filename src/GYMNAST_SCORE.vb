@@ -21,8 +21,6 @@ Public Class GYMNAST_SCORE
             Me.GYMNASTBindingSource.EndEdit()
             Me.SCOREDataGridView.EndEdit()
             Me.SCOREBindingSource.EndEdit()
-            ' Saved rows are no longer being added: the ID queries would run on the saving connection.
-            IsAdding = False
             ' GYMNASTTableAdapter and SCORETableAdapter are set on the manager, so this writes
             ' gymnasts and their scores; the adapters left as Nothing are skipped.
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)

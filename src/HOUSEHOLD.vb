@@ -17,8 +17,6 @@ Public Class HOUSEHOLD
                 If b.Control.Text = "" AndAlso Me.HOUSEHOLDBindingSource.Current IsNot Nothing Then Me.HOUSEHOLDBindingSource.Current(b.BindingMemberInfo.BindingField) = b.DataSourceNullValue
             Next
             Me.HOUSEHOLDBindingSource.EndEdit()
-            ' Saved rows are no longer being added: the ID query would run on the saving connection.
-            IsAdding = False
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
 
         Catch ex As Exception
