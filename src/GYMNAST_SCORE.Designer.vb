@@ -54,7 +54,7 @@ Partial Class GYMNAST_SCORE
         Me.SCOREBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SCORETableAdapter = New SoltaBex.SoltaBexDataSetTableAdapters.SCORETableAdapter()
         Me.SCOREDataGridView = New System.Windows.Forms.DataGridView()
-        Me.Gymnast_ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Score_ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -329,20 +329,20 @@ Partial Class GYMNAST_SCORE
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.SCOREDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.SCOREDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SCOREDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Gymnast_ID, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
+        Me.SCOREDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Score_ID, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.SCOREDataGridView.DataSource = Me.SCOREBindingSource
         Me.SCOREDataGridView.Location = New System.Drawing.Point(60, 321)
         Me.SCOREDataGridView.Name = "SCOREDataGridView"
         Me.SCOREDataGridView.Size = New System.Drawing.Size(681, 220)
         Me.SCOREDataGridView.TabIndex = 11
         '
-        'Gymnast_ID
+        'Score_ID
         '
-        Me.Gymnast_ID.DataPropertyName = "Score_ID"
-        Me.Gymnast_ID.HeaderText = "Score ID"
-        Me.Gymnast_ID.Name = "Gymnast_ID"
-        Me.Gymnast_ID.ReadOnly = True
-        Me.Gymnast_ID.Width = 65
+        Me.Score_ID.DataPropertyName = "Score_ID"
+        Me.Score_ID.HeaderText = "Score ID"
+        Me.Score_ID.Name = "Score_ID"
+        Me.Score_ID.ReadOnly = True
+        Me.Score_ID.Width = 65
         '
         'DataGridViewTextBoxColumn2
         '
@@ -606,7 +606,7 @@ Partial Class GYMNAST_SCORE
     Friend WithEvents Gymnast_LNameToolStripLabel As ToolStripLabel
     Friend WithEvents Gymnast_LNameToolStripTextBox As ToolStripTextBox
     Friend WithEvents FillBy1ToolStripButton As ToolStripButton
-    Friend WithEvents Gymnast_ID As DataGridViewTextBoxColumn
+    Friend WithEvents Score_ID As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewComboBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewComboBoxColumn

@@ -117,14 +117,13 @@ Public Class GYMNAST_SCORE
                 'Use same connection string with scoreTable adapter
                 cmd.Connection = Me.SCORETableAdapter.Connection
                 cmd.Connection.Open()
-                ' The grid column named Gymnast_ID is bound to Score_ID, so this ID goes into the
-                ' Score ID column. Example: if the largest Score_ID is 57, the last row gets 58.
+                ' Example: if the largest Score_ID is 57, the last row gets 58.
                 Dim objMaxID As Object = cmd.ExecuteScalar
                 If IsDBNull(objMaxID) Then objMaxID = 0
                 Dim IntId = CInt(objMaxID + 1)
                 cmd.Connection.Close()
                 'Place the incremented ID into the ID column of the last row
-                Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = IntId.ToString
+                Me.SCOREDataGridView.Rows(gr).Cells("Score_ID").Value = IntId.ToString
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -152,13 +151,12 @@ Public Class GYMNAST_SCORE
                 'Use same connection string with scoreTable adapter
                 cmd.Connection = Me.SCORETableAdapter.Connection
                 cmd.Connection.Open()
-                ' As in the score handler, the "Gymnast_ID" cell holds Score_ID.
                 Dim objMaxID As Object = cmd.ExecuteScalar
                 If IsDBNull(objMaxID) Then objMaxID = 0
                 i = CInt(objMaxID + 1)
                 cmd.Connection.Close()
                 'Place the incremented ID into the ID column of the last row
-                Me.SCOREDataGridView.Rows(gr).Cells("Gymnast_ID").Value = i.ToString
+                Me.SCOREDataGridView.Rows(gr).Cells("Score_ID").Value = i.ToString
                 i += 1
             End If
         Catch ex As Exception
