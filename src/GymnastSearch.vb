@@ -14,13 +14,11 @@ Public Class GymnastSearch
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Dim rowCount As Int32
-        Dim msg As Exception
         Try
             Me.SearchResultsTableAdapter.FillBy(Me.SoltaBexDataSet.SearchResults, CInt(cboLevel.SelectedValue), CStr(cboName.SelectedValue), CStr(cboEvent.SelectedValue), CStr(dtBegDate.Value), CStr(dtEndDate.Value))
 
         Catch ex As Exception
-            msg = ex
-            MsgBox(msg.Message, , "Error in the query")
+            MsgBox(ex.Message, , "Error in the query")
         End Try
 
         ' Runs even when the query fails, so the count and stats come from whatever the grid holds
