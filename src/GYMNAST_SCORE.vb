@@ -12,12 +12,7 @@ Public Class GYMNAST_SCORE
             Me.Validate()
             ' Mono's Validate and EndEdit leave the boxes' text and the grid's pending row out of
             ' the table; write them as .NET does.
-            ' Mono writes an empty box as "", where .NET writes the binding's null value, which a
-            ' required column refuses.
-            For Each b As Binding In Me.GYMNASTBindingSource.CurrencyManager.Bindings
-                b.WriteValue()
-                If b.Control.Text = "" AndAlso Me.GYMNASTBindingSource.Current IsNot Nothing Then Me.GYMNASTBindingSource.Current(b.BindingMemberInfo.BindingField) = b.DataSourceNullValue
-            Next
+            BoundBoxes.WriteValues(Me.GYMNASTBindingSource)
             Me.GYMNASTBindingSource.EndEdit()
             Me.SCOREDataGridView.EndEdit()
             Me.SCOREBindingSource.EndEdit()

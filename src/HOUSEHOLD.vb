@@ -10,12 +10,7 @@ Public Class HOUSEHOLD
             ' Validate and EndEdit push the focused box's pending text into the row; without them
             ' UpdateAll misses the last edit.
             ' Mono's Validate and EndEdit leave the boxes' text out of the row; write it as .NET does.
-            ' Mono writes an empty box as "", where .NET writes the binding's null value, which a
-            ' required column refuses.
-            For Each b As Binding In Me.HOUSEHOLDBindingSource.CurrencyManager.Bindings
-                b.WriteValue()
-                If b.Control.Text = "" AndAlso Me.HOUSEHOLDBindingSource.Current IsNot Nothing Then Me.HOUSEHOLDBindingSource.Current(b.BindingMemberInfo.BindingField) = b.DataSourceNullValue
-            Next
+            BoundBoxes.WriteValues(Me.HOUSEHOLDBindingSource)
             Me.HOUSEHOLDBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SoltaBexDataSet)
 
